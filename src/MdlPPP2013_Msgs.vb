@@ -1,5 +1,5 @@
 ' Holds prompt text for the template wizard stages and the custom-size choices.
-Module MdlPPP2013_Msgs
+Public Module MdlPPP2013_Msgs
 
 #Region "Commands Messages"
     Public Const TemplateWiz_Stage1 As String = "Please Select New Image Layout"

@@ -3,7 +3,7 @@
 ' and changing one means rebuilding the code that uses it. From the file handler region on,
 ' entries are public fields instead: they are set when the module is first used, and any code can
 ' reassign them. Some strings carry ~ markers or line breaks that shape how the text is shown.
-Module MdlPPP_Msgs1
+Public Module MdlPPP_Msgs1
 #Region "Help Messages"
 
     Public Const Msg_ToolPointer As String = "For help please press F1"
