@@ -27,15 +27,16 @@ Public Class TextsTests
 
     <Fact>
     Public Sub FieldsCanBeReassigned()
-        Dim before As String = TemplateWiz_Stage3
+        Dim stage3Before As String = TemplateWiz_Stage3
+        Dim notMatchBefore As String = Msg_PasswordNotMatch
         Try
             TemplateWiz_Stage3 = "Loading"
             Msg_PasswordNotMatch = "No match"
             Assert.Equal("Loading", MdlPPP2013_Msgs.TemplateWiz_Stage3)
             Assert.Equal("No match", MdlPPP_Msgs1.Msg_PasswordNotMatch)
         Finally
-            TemplateWiz_Stage3 = before
-            Msg_PasswordNotMatch = "Your Passwords Did Not Match"
+            TemplateWiz_Stage3 = stage3Before
+            Msg_PasswordNotMatch = notMatchBefore
         End Try
     End Sub
 
